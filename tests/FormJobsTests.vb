@@ -94,6 +94,15 @@ Public Class FormJobsTests
         form.btnDirectory.PerformClick()
     End Sub
 
+    ''' <summary>Writes P1/dbid.xml, chooses the folder, selects the file and edits DB_NAME.</summary>
+    Private Function SelectFileAndEdit() As String
+        Dim file = WriteDbid("P1", "a", "D:\repo\qc\P1")
+        ChooseRoot()
+        form.tvwDirectory.SelectedNode = NodeOf(file)
+        form.txtDB_NAME.Text = "edited"
+        Return file
+    End Function
+
     Private Shared Function Backups(file As String) As String()
         Return Directory.GetFiles(Path.GetDirectoryName(file), "*_backup_dbid.xml")
     End Function
@@ -168,10 +177,7 @@ Public Class FormJobsTests
 
     <Fact>
     Public Sub ApplyFile_WritesBackupOfValuesAsReadThenTheEdits()
-        Dim file = WriteDbid("P1", "a", "D:\repo\qc\P1")
-        ChooseRoot()
-        form.tvwDirectory.SelectedNode = NodeOf(file)
-        form.txtDB_NAME.Text = "edited"
+        Dim file = SelectFileAndEdit()
         form.btnApplySingle.PerformClick()
 
         Dim backup = Assert.Single(Backups(file))
@@ -185,10 +191,7 @@ Public Class FormJobsTests
 
     <Fact>
     Public Sub ResetFile_DiscardsEdits()
-        Dim file = WriteDbid("P1", "a", "D:\repo\qc\P1")
-        ChooseRoot()
-        form.tvwDirectory.SelectedNode = NodeOf(file)
-        form.txtDB_NAME.Text = "edited"
+        Dim file = SelectFileAndEdit()
         form.txtPHYSICAL_DIRECTORY.Text = "edited"
         form.btnResetSingle.PerformClick()
         Assert.Equal("a_DB_NAME", form.txtDB_NAME.Text)
