@@ -30,8 +30,8 @@ Public Class frmModifyDbid_ALM
     Dim strPR_IS_QPM_AUTO_CALC_ENABLED As String
 
     ''' <summary>
-    ''' The dialog result is not checked, so Cancel leaves the previous path in place. Both groups
-    ''' are re-enabled whatever is chosen.
+    ''' The dialog result is not checked, so Cancel leaves the previous path in place. The tree is
+    ''' rebuilt even when the path stays the same. Both groups are re-enabled whatever is chosen.
     ''' </summary>
     Private Sub btnDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDirectory.Click
         ClearFields()
@@ -39,6 +39,7 @@ Public Class frmModifyDbid_ALM
         grpDbid.Enabled = False
         grpGlobal.Enabled = False
         FolderBrowserDialog1.ShowDialog()
+        If txtPath.Text = FolderBrowserDialog1.SelectedPath Then txtPath_TextChanged(txtPath, EventArgs.Empty)
         txtPath.Text = FolderBrowserDialog1.SelectedPath
         btnApplySingle.Enabled = False
         btnResetSingle.Enabled = False
@@ -145,8 +146,7 @@ Public Class frmModifyDbid_ALM
     End Sub
     ''' <summary>
     ''' Loads one dbid.xml into the form-level fields in the element order used by both writers. A
-    ''' missing element makes Item return Nothing and throws on InnerText. The fields read before it
-    ''' are updated, and the rest keep the values of the previously read file.
+    ''' missing element makes Item return Nothing, and its field is set to Nothing as well.
     ''' </summary>
     Public Sub Read_dbidXML(ByVal strPathFile As String)
         Dim objStreamReader As IO.StreamReader
@@ -161,27 +161,27 @@ Public Class frmModifyDbid_ALM
             ' Stops the document from fetching external DTDs or entities while parsing.
             xmlOurXMLDocument.XmlResolver = Nothing
             xmlOurXMLDocument.LoadXml(strResultText)
-            strPROJECT_NAME = xmlOurXMLDocument.DocumentElement.Item("PROJECT_NAME").InnerText
-            strDB_TYPE = xmlOurXMLDocument.DocumentElement.Item("DB_TYPE").InnerText
-            strDESCRIPTION = xmlOurXMLDocument.DocumentElement.Item("DESCRIPTION").InnerText
-            strDB_CONNSTR_FORMAT = xmlOurXMLDocument.DocumentElement.Item("DB_CONNSTR_FORMAT").InnerText
-            strDB_NATIVE_AUTHENTICATION = xmlOurXMLDocument.DocumentElement.Item("DB_NATIVE_AUTHENTICATION").InnerText
-            strDB_NAME = xmlOurXMLDocument.DocumentElement.Item("DB_NAME").InnerText
-            strDBSERVER_NAME = xmlOurXMLDocument.DocumentElement.Item("DBSERVER_NAME").InnerText
-            strDB_USER_PASS = xmlOurXMLDocument.DocumentElement.Item("DB_USER_PASS").InnerText
-            strPR_HAS_VCSDB = xmlOurXMLDocument.DocumentElement.Item("PR_HAS_VCSDB").InnerText
-            strPHYSICAL_DIRECTORY = xmlOurXMLDocument.DocumentElement.Item("PHYSICAL_DIRECTORY").InnerText
-            strUSERS_QUOTA = xmlOurXMLDocument.DocumentElement.Item("USERS_QUOTA").InnerText
-            strPR_IS_ACTIVE = xmlOurXMLDocument.DocumentElement.Item("PR_IS_ACTIVE").InnerText
-            strSAQ_IS_ACTIVE = xmlOurXMLDocument.DocumentElement.Item("SAQ_IS_ACTIVE").InnerText
-            strVM_REPOSITORY = xmlOurXMLDocument.DocumentElement.Item("VM_REPOSITORY").InnerText
-            strPR_LANGUAGE = xmlOurXMLDocument.DocumentElement.Item("PR_LANGUAGE").InnerText
-            strPROJECT_TYPE = xmlOurXMLDocument.DocumentElement.Item("PROJECT_TYPE").InnerText
-            strIS_TEMPLATE = xmlOurXMLDocument.DocumentElement.Item("IS_TEMPLATE").InnerText
-            strPROJECT_UID = xmlOurXMLDocument.DocumentElement.Item("PROJECT_UID").InnerText
-            strPR_IS_UNICODE = xmlOurXMLDocument.DocumentElement.Item("PR_IS_UNICODE").InnerText
-            strPR_SMART_REPOSITORY_ENABLED = xmlOurXMLDocument.DocumentElement.Item("PR_SMART_REPOSITORY_ENABLED").InnerText
-            strPR_IS_QPM_AUTO_CALC_ENABLED = xmlOurXMLDocument.DocumentElement.Item("PR_IS_QPM_AUTO_CALC_ENABLED").InnerText
+            strPROJECT_NAME = xmlOurXMLDocument.DocumentElement.Item("PROJECT_NAME")?.InnerText
+            strDB_TYPE = xmlOurXMLDocument.DocumentElement.Item("DB_TYPE")?.InnerText
+            strDESCRIPTION = xmlOurXMLDocument.DocumentElement.Item("DESCRIPTION")?.InnerText
+            strDB_CONNSTR_FORMAT = xmlOurXMLDocument.DocumentElement.Item("DB_CONNSTR_FORMAT")?.InnerText
+            strDB_NATIVE_AUTHENTICATION = xmlOurXMLDocument.DocumentElement.Item("DB_NATIVE_AUTHENTICATION")?.InnerText
+            strDB_NAME = xmlOurXMLDocument.DocumentElement.Item("DB_NAME")?.InnerText
+            strDBSERVER_NAME = xmlOurXMLDocument.DocumentElement.Item("DBSERVER_NAME")?.InnerText
+            strDB_USER_PASS = xmlOurXMLDocument.DocumentElement.Item("DB_USER_PASS")?.InnerText
+            strPR_HAS_VCSDB = xmlOurXMLDocument.DocumentElement.Item("PR_HAS_VCSDB")?.InnerText
+            strPHYSICAL_DIRECTORY = xmlOurXMLDocument.DocumentElement.Item("PHYSICAL_DIRECTORY")?.InnerText
+            strUSERS_QUOTA = xmlOurXMLDocument.DocumentElement.Item("USERS_QUOTA")?.InnerText
+            strPR_IS_ACTIVE = xmlOurXMLDocument.DocumentElement.Item("PR_IS_ACTIVE")?.InnerText
+            strSAQ_IS_ACTIVE = xmlOurXMLDocument.DocumentElement.Item("SAQ_IS_ACTIVE")?.InnerText
+            strVM_REPOSITORY = xmlOurXMLDocument.DocumentElement.Item("VM_REPOSITORY")?.InnerText
+            strPR_LANGUAGE = xmlOurXMLDocument.DocumentElement.Item("PR_LANGUAGE")?.InnerText
+            strPROJECT_TYPE = xmlOurXMLDocument.DocumentElement.Item("PROJECT_TYPE")?.InnerText
+            strIS_TEMPLATE = xmlOurXMLDocument.DocumentElement.Item("IS_TEMPLATE")?.InnerText
+            strPROJECT_UID = xmlOurXMLDocument.DocumentElement.Item("PROJECT_UID")?.InnerText
+            strPR_IS_UNICODE = xmlOurXMLDocument.DocumentElement.Item("PR_IS_UNICODE")?.InnerText
+            strPR_SMART_REPOSITORY_ENABLED = xmlOurXMLDocument.DocumentElement.Item("PR_SMART_REPOSITORY_ENABLED")?.InnerText
+            strPR_IS_QPM_AUTO_CALC_ENABLED = xmlOurXMLDocument.DocumentElement.Item("PR_IS_QPM_AUTO_CALC_ENABLED")?.InnerText
             objStreamReader.Close()
             objStreamReader = Nothing
         Catch ex As Exception
@@ -383,9 +383,8 @@ Public Class frmModifyDbid_ALM
     End Sub
 
     ''' <summary>
-    ''' A leading "/" marks the physical directory as Unix, and anything else as Windows.
-    ''' Evaluate_PHYSICAL_DIRECTORY relies on this label. If no file has been read yet, the field is
-    ''' Nothing, IndexOf throws, and the boxes after it stay unfilled.
+    ''' A leading "/" marks the physical directory as Unix, and anything else, a missing one too, as
+    ''' Windows. Evaluate_PHYSICAL_DIRECTORY relies on this label.
     ''' </summary>
     Private Sub PopulateGUI()
         Try
@@ -398,7 +397,7 @@ Public Class frmModifyDbid_ALM
             txtDBSERVER_NAME.Text = strDBSERVER_NAME
             txtDB_USER_PASS.Text = strDB_USER_PASS
             txtPR_HAS_VCSDB.Text = strPR_HAS_VCSDB
-            If strPHYSICAL_DIRECTORY.IndexOf("/") = 0 Then
+            If InStr(strPHYSICAL_DIRECTORY, "/") = 1 Then
                 lblOSType.Text = "Unix FS"
             Else
                 lblOSType.Text = "Windows FS"
@@ -471,7 +470,7 @@ Public Class frmModifyDbid_ALM
     End Sub
     ''' <summary>
     ''' Each selected field also prepends a line break to the whole message, so the text is only for
-    ''' confirmation. Processing starts at the tree root, which needs a scanned path.
+    ''' confirmation. Processing starts at the tree root, so with an empty tree nothing is changed.
     ''' </summary>
     Private Sub btnApplyAllGlobal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnApplyAllGlobal.Click
         Dim txtMSG As String
@@ -497,7 +496,7 @@ Public Class frmModifyDbid_ALM
         End If
         txtMSG = txtMSG & vbCrLf & "Do you wish to proceed?"
         If MsgBox(txtMSG, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, "Attention!") = MsgBoxResult.Yes Then
-            GetNodes(tvwDirectory.Nodes(0))
+            If tvwDirectory.Nodes.Count > 0 Then GetNodes(tvwDirectory.Nodes(0))
         End If
 
     End Sub
@@ -574,11 +573,10 @@ Public Class frmModifyDbid_ALM
     ''' </summary>
     Private Function Evaluate_PHYSICAL_DIRECTORY(ByVal strPhysical As String) As String
         Try
-            ' The Windows test comes first, so a file labelled "Windows FS" always searches for
-            ' "\qc", even when "Use Unix FS" is checked. HandleGlobalControls checks radUxToWin on
-            ' every global text change, so this branch is taken unless the user picks Unix again
-            ' afterwards.
-            If lblOSType.Text = "Windows FS" Or radUxToWin.Checked Then
+            ' The file's own label picks the marker, so a file labelled "Windows FS" searches for
+            ' "\qc" and one labelled "Unix FS" for "/qc", whichever style is chosen for the result.
+            ' The radio buttons decide only for an unlabelled path.
+            If lblOSType.Text = "Windows FS" Or (lblOSType.Text <> "Unix FS" And radUxToWin.Checked) Then
                 Return Microsoft.VisualBasic.Strings.Left(strPhysical, strPhysical.LastIndexOf("\qc"))
             ElseIf lblOSType.Text = "Unix FS" Or radWinToUx.Checked = True Then
                 Return Microsoft.VisualBasic.Strings.Left(strPhysical, strPhysical.LastIndexOf("/qc"))
@@ -690,12 +688,12 @@ Public Class frmModifyDbid_ALM
     End Sub
 
     ''' <summary>
-    ''' Apply All is enabled only while at least one global box has text. Every call also resets the
-    ''' conversion choice to Windows.
+    ''' Apply All is enabled only while at least one global box has text. Every call also chooses
+    ''' Windows for the conversion, unless Unix is already chosen.
     ''' </summary>
     Private Sub HandleGlobalControls()
         Dim blnChanged As Boolean = True
-        radUxToWin.Checked = True
+        If Not radWinToUx.Checked Then radUxToWin.Checked = True
 
         If Len(txtDB_CONNSTR_FORMATGlobal.Text) = 0 And Len(txtDB_NATIVE_AUTHENTICATIONGlobal.Text) = 0 And Len(txtDB_TYPEGlobal.Text) = 0 And Len(txtDB_USER_PASSGlobal.Text) = 0 And Len(txtDBSERVER_NAMEGlobal.Text) = 0 And Len(txtPHYSICAL_DIRECTORYGlobal.Text) = 0 Then
             blnChanged = False

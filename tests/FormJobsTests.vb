@@ -150,10 +150,10 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
-    Public Sub ViewFile_FillsBoxesAndFolderClearsThem_AndAPartReadKeepsTheRest()
+    Public Sub ViewFile_FillsBoxesAndFolderClearsThem_AndAMissingElementReadsEmpty()
         Dim windows = WriteDbid("P1", "a", "D:\repo\qc\P1")
         Dim unix = WriteDbid("P2", "b", "/opt/repo/qc/P2")
-        Dim broken = WriteDbid("P3", "c", "x", omit:="DB_USER_PASS")
+        Dim broken = WriteDbid("P3", "c", "x", omit:="PHYSICAL_DIRECTORY")
         ChooseRoot()
         form.tvwDirectory.SelectedNode = NodeOf(windows)
         Assert.Equal(Names.Select(Function(n) If(n = "PHYSICAL_DIRECTORY", "D:\repo\qc\P1", "a_" & n)), Boxes())
@@ -168,11 +168,9 @@ Public Class FormJobsTests
         form.tvwDirectory.SelectedNode = NodeOf(unix)
         Assert.Equal("Unix FS", form.lblOSType.Text)
 
-        ' The elements before the missing one come from the new file, the rest stay from the last.
+        ' None of the last file's values stay, neither for the missing element nor after it.
         form.tvwDirectory.SelectedNode = NodeOf(broken)
-        Assert.EndsWith("Acceptable if using repository from QC 10 or earlier", form.sbMainStatus.Text)
-        Assert.Equal("c_DBSERVER_NAME", form.txtDBSERVER_NAME.Text)
-        Assert.Equal("b_PR_HAS_VCSDB", form.txtPR_HAS_VCSDB.Text)
+        Assert.Equal(Names.Select(Function(n) If(n = "PHYSICAL_DIRECTORY", "", "c_" & n)), Boxes())
     End Sub
 
     <Fact>
@@ -200,14 +198,15 @@ Public Class FormJobsTests
 
     <Fact>
     Public Sub ApplyGlobal_AsksThenRewritesEveryFileWithTheFilledValues()
-        Dim files = {WriteDbid("P1", "a", "D:\repo\qc\P1"), WriteDbid(Path.Combine("deep", "P2"), "b", "E:\old\qc\Default\P2")}
+        Dim files = {WriteDbid("P1", "a", "D:\repo\qc\P1"), WriteDbid(Path.Combine("deep", "P2"), "b", "E:\old\qc\Default\P2"),
+                     WriteDbid("P3", "c", "/old/qc/P3", omit:="PR_SMART_REPOSITORY_ENABLED")}
         ChooseRoot()
+        form.radWinToUx.Checked = True
         form.txtDB_TYPEGlobal.Text = "ORACLE"
         form.txtPHYSICAL_DIRECTORYGlobal.Text = "/opt/repo"
         Assert.Equal("Will Change", form.lblDB_TYPEGlobalChange.Text)
         Assert.Equal("", form.lblDB_USER_PASSGlobalChange.Text)
         Assert.True(form.btnApplyAllGlobal.Enabled)
-        form.radWinToUx.Checked = True
 
         Answer("No")
         form.btnApplyAllGlobal.PerformClick()
@@ -216,10 +215,20 @@ Public Class FormJobsTests
         Answer("Yes")
         form.btnApplyAllGlobal.PerformClick()
         Assert.All(files, Sub(f) Assert.Single(Backups(f)))
-        Assert.Equal({"ORACLE", "ORACLE"}, files.Select(Function(f) ReadValue(f, "DB_TYPE")))
-        Assert.Equal({"a_DB_TYPE", "b_DB_TYPE"}, files.Select(Function(f) ReadValue(Backups(f)(0), "DB_TYPE")))
-        Assert.Equal({"a_DB_USER_PASS", "b_DB_USER_PASS"}, files.Select(Function(f) ReadValue(f, "DB_USER_PASS")))
-        Assert.Equal({"/opt/repo/qc/P1", "/opt/repo/qc/Default/P2"}, files.Select(Function(f) ReadValue(f, "PHYSICAL_DIRECTORY")))
+        Assert.Equal({"ORACLE", "ORACLE", "ORACLE"}, files.Select(Function(f) ReadValue(f, "DB_TYPE")))
+        Assert.Equal({"a_DB_TYPE", "b_DB_TYPE", "c_DB_TYPE"}, files.Select(Function(f) ReadValue(Backups(f)(0), "DB_TYPE")))
+        Assert.Equal({"a_DB_USER_PASS", "b_DB_USER_PASS", "c_DB_USER_PASS"}, files.Select(Function(f) ReadValue(f, "DB_USER_PASS")))
+        ' The file missing an element keeps its own value after it, in the backup and in the file.
+        Assert.Equal({"c_PR_IS_QPM_AUTO_CALC_ENABLED", "c_PR_IS_QPM_AUTO_CALC_ENABLED"},
+                     {Backups(files(2))(0), files(2)}.Select(Function(f) ReadValue(f, "PR_IS_QPM_AUTO_CALC_ENABLED")))
+        Assert.Equal({"/opt/repo/qc/P1", "/opt/repo/qc/Default/P2", "/opt/repo/qc/P3"}, files.Select(Function(f) ReadValue(f, "PHYSICAL_DIRECTORY")))
+
+        ' Back to Windows: the Unix paths written above get their prefix swapped as well.
+        form.txtPHYSICAL_DIRECTORYGlobal.Text = "W:\new"
+        form.radUxToWin.Checked = True
+        Answer("Yes")
+        form.btnApplyAllGlobal.PerformClick()
+        Assert.Equal({"W:\new\qc\P1", "W:\new\qc\Default\P2", "W:\new\qc\P3"}, files.Select(Function(f) ReadValue(f, "PHYSICAL_DIRECTORY")))
     End Sub
 
     <Fact>
