@@ -59,7 +59,7 @@ Public Class frmModifyDbid_ALM
             sbMainStatus.Text = "Searching directory, please wait..."
             Dim myNode As TreeNode
             myNode = tvwDirectory.Nodes.Add(txtPath.Text, txtPath.Text, 0, 1)
-            FindFiles((txtPath.Text), True, myNode)
+            FindFiles(txtPath.Text, True, myNode)
             sbMainStatus.Text = "Search complete!!!"
         Catch ex As Exception
             sbMainStatus.Text = ex.Message
@@ -152,8 +152,6 @@ Public Class frmModifyDbid_ALM
         Dim objStreamReader As IO.StreamReader
         Dim strResultText As String
         Dim xmlOurXMLDocument = New Xml.XmlDocument
-        Dim xnlOurCollection As Xml.XmlNodeList
-        Dim xnOurNode As Xml.XmlNode
 
         Try
             objStreamReader = New IO.StreamReader(strPathFile)
@@ -193,8 +191,6 @@ Public Class frmModifyDbid_ALM
         objStreamReader = Nothing
         strResultText = Nothing
         xmlOurXMLDocument = Nothing
-        xnlOurCollection = Nothing
-        xnOurNode = Nothing
 
     End Sub
     ''' <summary>
